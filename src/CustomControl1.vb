@@ -1,0 +1,4 @@
+Partial Class CustomControl1
+    Inherits Control
+
+End Class
