@@ -37,6 +37,7 @@ Partial Class Form6
         Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1.Location = New System.Drawing.Point(0, 0)
         Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.RowTemplate.Height = 34
         Me.DataGridView1.Size = New System.Drawing.Size(1264, 598)
         Me.DataGridView1.TabIndex = 0
         '

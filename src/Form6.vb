@@ -98,17 +98,14 @@ Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' Builds the table behind the grid. Columns are added after DataSource is set, and the grid
-    ''' creates its own columns from them. DataTable column names must be unique, so Columns.Add
-    ''' throws if two player settings hold the same name. It also throws if this method is called a
-    ''' second time on the same dt1.
+    ''' Builds the table behind the grid. DataSource is set once the columns and rows exist, and the
+    ''' grid creates its own columns and rows from them (Mono's grid takes them only when it is
+    ''' bound). DataTable column names must be unique, so Columns.Add throws if two player settings
+    ''' hold the same name. It also throws if this method is called a second time on the same dt1.
     ''' </summary>
     Public Sub DataGrid1DATEN()
 
         dt1.TableName = "Tarok"
-
-        DataGridView1.DataSource = dt1
-
 
         dt1.Columns.Add("NR")
         dt1.Columns.Add("Spiel")
@@ -163,6 +160,8 @@ Public Class Form6
         dt1.Rows.Add(Z13)
         dt1.Rows.Add(Z14)
         dt1.Rows.Add(Z15)
+
+        DataGridView1.DataSource = dt1
     End Sub
 
 
