@@ -9,8 +9,9 @@ Namespace My
             MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
             Me.IsSingleInstance = False
             Me.EnableVisualStyles = True
-            ' Read by MySettings.AutoSaveSettings: player names and values are saved on exit.
-            Me.SaveMySettingsOnExit = True
+            ' Read by MySettings.AutoSaveSettings: nothing changes a setting, so none is saved on
+            ' exit and user.config is only read.
+            Me.SaveMySettingsOnExit = False
             Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
 
