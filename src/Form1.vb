@@ -79,18 +79,8 @@ Public Class Form1
         ' Without a value the win/lose and partner handlers only clear.
         Spielwert = 0
         With UC_Spielergebnis18
-            .RadioButton1.Checked = False
-            .RadioButton2.Checked = False
-            .RadioButton3.Checked = False
-            .RadioButton4.Checked = False
-            .RadioButton5.Checked = False
-            .RadioButton6.Checked = False
-            .RadioButton7.Checked = False
-            .RadioButton8.Checked = False
-            .RadioButton13.Checked = False
-            .RadioButton14.Checked = False
-            .RadioButton15.Checked = False
-            .RadioButton16.Checked = False
+            .Radio_1_8_2_7_4_6_5_3_false()
+            .Radio_13_14_15_16_false()
             .TextBox76.Text = 0
             .TextBox1.Text = 0
             .TextBox2.Text = 0

@@ -485,7 +485,7 @@ Public Class UC_Spielergebnis
     ''' Clears the partner selection. Unchecking an option that was checked raises its
     ''' CheckedChanged handler, so the partner handlers also run from here.
     ''' </summary>
-    Private Sub Radio_13_14_15_16_false()
+    Sub Radio_13_14_15_16_false()
         RadioButton13.Checked = False
         RadioButton14.Checked = False
         RadioButton15.Checked = False
@@ -494,7 +494,7 @@ Public Class UC_Spielergebnis
     ''' <summary>
     ''' Clears every win/lose choice, used when no game value is set.
     ''' </summary>
-    Private Sub Radio_1_8_2_7_4_6_5_3_false()
+    Sub Radio_1_8_2_7_4_6_5_3_false()
         RadioButton1.Checked = False
         RadioButton8.Checked = False
         RadioButton2.Checked = False
