@@ -828,6 +828,9 @@ Public Class UC_Prämien
         TextBox9.Text = 0
         TextBox13.Text = 0
         TextBox12.Text = 0
+        TextBox10.Text = 0
+        TextBox16.Text = 0
+        TextBox18.Text = 0
         TextBox11.Text = 0
         TextBox8.Text = 0
 
