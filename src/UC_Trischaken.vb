@@ -252,8 +252,8 @@ Public Class UC_Trischaken
             Form1.SpielerErgTriFrei1 = 1
         Else
             k1 = 0
-            ' Unchecking zeroes all four boxes. The ks = 1 branch below writes only for this
-            ' handler's own player, so it does not refill them.
+            ' Unchecking zeroes all four boxes. The ks = 1 and ks = 2 branches below refill them
+            ' for the players still free.
             TextBox76.Text = 0
             TextBox1.Text = 0
             TextBox2.Text = 0
@@ -285,13 +285,10 @@ Public Class UC_Trischaken
                 ' One free player gains three times Spielwert and the other three lose it once, so
                 ' the column sum is zero. With Spielwert 5 that gives 15, -5, -5 and -5.
                 If ks = 1 Then
-
-                    If k1 = 1 Then
-                        TextBox76.Text = Form1.Spielwert * 3
-                        TextBox1.Text = Form1.Spielwert * -1
-                        TextBox2.Text = Form1.Spielwert * -1
-                        TextBox3.Text = Form1.Spielwert * -1
-                    End If
+                    If k1 = 1 Then TextBox76.Text = Form1.Spielwert * 3 Else TextBox76.Text = Form1.Spielwert * -1
+                    If k2 = 1 Then TextBox1.Text = Form1.Spielwert * 3 Else TextBox1.Text = Form1.Spielwert * -1
+                    If k3 = 1 Then TextBox2.Text = Form1.Spielwert * 3 Else TextBox2.Text = Form1.Spielwert * -1
+                    If k4 = 1 Then TextBox3.Text = Form1.Spielwert * 3 Else TextBox3.Text = Form1.Spielwert * -1
                 End If
                 ' Two free players gain Spielwert each and the other two lose it. With Spielwert 5
                 ' that gives 5, 5, -5 and -5.
@@ -340,13 +337,10 @@ Public Class UC_Trischaken
                 CheckBox4.Checked = False
             Else
                 If ks = 1 Then
-
-                    If k2 = 1 Then
-                        TextBox76.Text = Form1.Spielwert * -1
-                        TextBox1.Text = Form1.Spielwert * 3
-                        TextBox2.Text = Form1.Spielwert * -1
-                        TextBox3.Text = Form1.Spielwert * -1
-                    End If
+                    If k1 = 1 Then TextBox76.Text = Form1.Spielwert * 3 Else TextBox76.Text = Form1.Spielwert * -1
+                    If k2 = 1 Then TextBox1.Text = Form1.Spielwert * 3 Else TextBox1.Text = Form1.Spielwert * -1
+                    If k3 = 1 Then TextBox2.Text = Form1.Spielwert * 3 Else TextBox2.Text = Form1.Spielwert * -1
+                    If k4 = 1 Then TextBox3.Text = Form1.Spielwert * 3 Else TextBox3.Text = Form1.Spielwert * -1
                 End If
                 If ks = 2 Then
                     If k1 = 1 Then TextBox76.Text = Form1.Spielwert * 1 Else TextBox76.Text = Form1.Spielwert * -1
@@ -393,13 +387,10 @@ Public Class UC_Trischaken
                 CheckBox4.Checked = False
             Else
                 If ks = 1 Then
-
-                    If k3 = 1 Then
-                        TextBox76.Text = Form1.Spielwert * -1
-                        TextBox1.Text = Form1.Spielwert * -1
-                        TextBox2.Text = Form1.Spielwert * 3
-                        TextBox3.Text = Form1.Spielwert * -1
-                    End If
+                    If k1 = 1 Then TextBox76.Text = Form1.Spielwert * 3 Else TextBox76.Text = Form1.Spielwert * -1
+                    If k2 = 1 Then TextBox1.Text = Form1.Spielwert * 3 Else TextBox1.Text = Form1.Spielwert * -1
+                    If k3 = 1 Then TextBox2.Text = Form1.Spielwert * 3 Else TextBox2.Text = Form1.Spielwert * -1
+                    If k4 = 1 Then TextBox3.Text = Form1.Spielwert * 3 Else TextBox3.Text = Form1.Spielwert * -1
                 End If
                 If ks = 2 Then
                     If k1 = 1 Then TextBox76.Text = Form1.Spielwert * 1 Else TextBox76.Text = Form1.Spielwert * -1
@@ -445,13 +436,10 @@ Public Class UC_Trischaken
                 CheckBox4.Checked = False
             Else
                 If ks = 1 Then
-
-                    If k4 = 1 Then
-                        TextBox76.Text = Form1.Spielwert * -1
-                        TextBox1.Text = Form1.Spielwert * -1
-                        TextBox2.Text = Form1.Spielwert * -1
-                        TextBox3.Text = Form1.Spielwert * 3
-                    End If
+                    If k1 = 1 Then TextBox76.Text = Form1.Spielwert * 3 Else TextBox76.Text = Form1.Spielwert * -1
+                    If k2 = 1 Then TextBox1.Text = Form1.Spielwert * 3 Else TextBox1.Text = Form1.Spielwert * -1
+                    If k3 = 1 Then TextBox2.Text = Form1.Spielwert * 3 Else TextBox2.Text = Form1.Spielwert * -1
+                    If k4 = 1 Then TextBox3.Text = Form1.Spielwert * 3 Else TextBox3.Text = Form1.Spielwert * -1
                 End If
                 If ks = 2 Then
                     If k1 = 1 Then TextBox76.Text = Form1.Spielwert * 1 Else TextBox76.Text = Form1.Spielwert * -1

@@ -129,6 +129,18 @@ Public Class Hauptfenster
                 Neu(F, 1)
                 F.UC_Trischaken1.CheckBox2.Checked = True
                 Assert.Equal("-10 30 -10 -10", Spielergebnis(F))
+
+                ' Unticking one of two free players leaves the other one free alone, in each box's handler.
+                Dim Frei = {F.UC_Trischaken1.CheckBox1, F.UC_Trischaken1.CheckBox2, F.UC_Trischaken1.CheckBox3, F.UC_Trischaken1.CheckBox4}
+                For b As Integer = 0 To 3
+                    Neu(F, 1)
+                    Frei(b).Checked = True
+                    Frei((b + 1) Mod 4).Checked = True
+                    Frei(b).Checked = False
+                    Dim Erwartet = {-10, -10, -10, -10}
+                    Erwartet((b + 1) Mod 4) = 30
+                    Assert.Equal(String.Join(" ", Erwartet), Spielergebnis(F))
+                Next
             End Sub)
     End Sub
 
