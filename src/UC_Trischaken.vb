@@ -604,7 +604,7 @@ Public Class UC_Trischaken
             KalkTrisch(0, 0, 0, 1)
             ErgÜbernehemen(TextBox76.Text)
         Else
-            SPB = 0
+            SPC = 0
         End If
         Form1.Kalk()
 
@@ -620,7 +620,7 @@ Public Class UC_Trischaken
             KalkTrisch(0, 0, 0, 2)
             ErgÜbernehemen(TextBox1.Text)
         Else
-            SPB = 0
+            SPC = 0
         End If
         Form1.Kalk()
 
@@ -636,7 +636,7 @@ Public Class UC_Trischaken
             KalkTrisch(0, 0, 0, 3)
             ErgÜbernehemen(TextBox2.Text)
         Else
-            SPB = 0
+            SPC = 0
         End If
         Form1.Kalk()
 
@@ -652,7 +652,7 @@ Public Class UC_Trischaken
             KalkTrisch(0, 0, 0, 4)
             ErgÜbernehemen(TextBox3.Text)
         Else
-            SPB = 0
+            SPC = 0
         End If
         Form1.Kalk()
 
