@@ -629,7 +629,7 @@ Public Class UC_Prämien
 
             ' A scored Valat shuts out every other premium. They are unticked, zeroed and disabled
             ' until Valat is unticked again.
-            Pärmien_no_enabled()
+            Prämien_no_enabled()
 
         Else
 
@@ -640,9 +640,9 @@ Public Class UC_Prämien
             ' Verloren for Valat is hidden again whenever Valat is off.
             CheckBox93.Visible = False
 
-            ' Pärmien_enabled unticks everything too, so leaving Valat makes every other premium
+            ' Prämien_enabled unticks everything too, so leaving Valat makes every other premium
             ' start from blank.
-            Pärmien_enabled()
+            Prämien_enabled()
 
         End If
 
@@ -670,7 +670,7 @@ Public Class UC_Prämien
 
             TextBox8.Text = TextBox5.Text * -2
 
-            Pärmien_no_enabled()
+            Prämien_no_enabled()
 
         ElseIf CheckBox94.Checked = True And CheckBox95.Checked = True Then
 
@@ -681,7 +681,7 @@ Public Class UC_Prämien
 
             TextBox8.Text = TextBox5.Text * 2
 
-            Pärmien_no_enabled()
+            Prämien_no_enabled()
 
         Else
 
@@ -691,7 +691,7 @@ Public Class UC_Prämien
             CheckBox95.Checked = False
             CheckBox93.Visible = False
 
-            Pärmien_enabled()
+            Prämien_enabled()
 
         End If
 
@@ -715,12 +715,12 @@ Public Class UC_Prämien
         If CheckBox94.Checked = True And CheckBox95.Checked = True And CheckBox93.Checked = True Then
 
             TextBox8.Text = TextBox5.Text * -2
-            Pärmien_no_enabled()
+            Prämien_no_enabled()
 
         ElseIf CheckBox95.Checked = True And CheckBox93.Checked = True Then
 
             TextBox8.Text = TextBox5.Text * -1
-            Pärmien_no_enabled()
+            Prämien_no_enabled()
 
         Else
 
@@ -730,7 +730,7 @@ Public Class UC_Prämien
             CheckBox95.Checked = False
             CheckBox93.Visible = False
 
-            Pärmien_enabled()
+            Prämien_enabled()
 
         End If
 
@@ -844,7 +844,7 @@ Public Class UC_Prämien
     ''' boxes are then disabled, and the result boxes and TextBox11 are zeroed directly. TextBox8 is
     ''' not touched here, so the Valat value survives.
     ''' </summary>
-    Public Sub Pärmien_no_enabled()
+    Public Sub Prämien_no_enabled()
 
         CheckBox107.Checked = False
         CheckBox106.Checked = False
@@ -921,7 +921,7 @@ Public Class UC_Prämien
     ''' Unticks and re-enables every premium other than Valat. The result boxes are left as they
     ''' are, so any zeroing comes from the handlers raised by the unticks.
     ''' </summary>
-    Public Sub Pärmien_enabled()
+    Public Sub Prämien_enabled()
 
         CheckBox107.Checked = False
         CheckBox106.Checked = False
