@@ -138,7 +138,7 @@ Public Class UC_Trischaken
     ''' sums to zero: a loser at -20 puts 20 in the winner's box. Any column with no button checked
     ''' in any row is then set to 0. verl is converted from text to Integer at the call.
     ''' </summary>
-    Sub ErgÜbernehemen(ByVal verl As Integer)
+    Sub ErgÜbernehmen(ByVal verl As Integer)
         If SPX = 1 Then TextBox76.Text = verl * -1
         If SPX = 2 Then TextBox1.Text = verl * -1
         If SPX = 3 Then TextBox2.Text = verl * -1
@@ -469,7 +469,7 @@ Public Class UC_Trischaken
             KalkTrisch(0, 1, 0, 0)
             ' Must follow KalkTrisch, because the loser's amount is read back from the box it has
             ' just filled.
-            ErgÜbernehemen(TextBox76.Text)
+            ErgÜbernehmen(TextBox76.Text)
         Else
             SPA = 0
         End If
@@ -487,7 +487,7 @@ Public Class UC_Trischaken
             RadioButton2.Checked = True
             SPA = 2
             KalkTrisch(0, 2, 0, 0)
-            ErgÜbernehemen(TextBox1.Text)
+            ErgÜbernehmen(TextBox1.Text)
         Else
             SPA = 0
         End If
@@ -503,7 +503,7 @@ Public Class UC_Trischaken
             RadioButton3.Checked = True
             SPA = 3
             KalkTrisch(0, 3, 0, 0)
-            ErgÜbernehemen(TextBox2.Text)
+            ErgÜbernehmen(TextBox2.Text)
         Else
             SPA = 0
         End If
@@ -519,7 +519,7 @@ Public Class UC_Trischaken
             RadioButton4.Checked = True
             SPA = 4
             KalkTrisch(0, 4, 0, 0)
-            ErgÜbernehemen(TextBox3.Text)
+            ErgÜbernehmen(TextBox3.Text)
         Else
             SPA = 0
         End If
@@ -535,7 +535,7 @@ Public Class UC_Trischaken
             RadioButton5.Checked = True
             SPB = 1
             KalkTrisch(0, 0, 1, 0)
-            ErgÜbernehemen(TextBox76.Text)
+            ErgÜbernehmen(TextBox76.Text)
         Else
             SPB = 0
         End If
@@ -552,7 +552,7 @@ Public Class UC_Trischaken
             Form1.SpielerErgTri = 22
             SPB = 2
             KalkTrisch(0, 0, 2, 0)
-            ErgÜbernehemen(TextBox1.Text)
+            ErgÜbernehmen(TextBox1.Text)
         Else
             SPB = 0
         End If
@@ -569,7 +569,7 @@ Public Class UC_Trischaken
 
             SPB = 3
             KalkTrisch(0, 0, 3, 0)
-            ErgÜbernehemen(TextBox2.Text)
+            ErgÜbernehmen(TextBox2.Text)
         Else
             SPB = 0
         End If
@@ -586,7 +586,7 @@ Public Class UC_Trischaken
 
             SPB = 4
             KalkTrisch(0, 0, 4, 0)
-            ErgÜbernehemen(TextBox3.Text)
+            ErgÜbernehmen(TextBox3.Text)
         Else
             SPB = 0
         End If
@@ -602,7 +602,7 @@ Public Class UC_Trischaken
             Form1.SpielerErgTri = 13
             SPC = 1
             KalkTrisch(0, 0, 0, 1)
-            ErgÜbernehemen(TextBox76.Text)
+            ErgÜbernehmen(TextBox76.Text)
         Else
             SPC = 0
         End If
@@ -618,7 +618,7 @@ Public Class UC_Trischaken
             Form1.SpielerErgTri = 23
             SPC = 2
             KalkTrisch(0, 0, 0, 2)
-            ErgÜbernehemen(TextBox1.Text)
+            ErgÜbernehmen(TextBox1.Text)
         Else
             SPC = 0
         End If
@@ -634,7 +634,7 @@ Public Class UC_Trischaken
             Form1.SpielerErgTri = 33
             SPC = 3
             KalkTrisch(0, 0, 0, 3)
-            ErgÜbernehemen(TextBox2.Text)
+            ErgÜbernehmen(TextBox2.Text)
         Else
             SPC = 0
         End If
@@ -650,7 +650,7 @@ Public Class UC_Trischaken
             Form1.SpielerErgTri = 43
             SPC = 4
             KalkTrisch(0, 0, 0, 4)
-            ErgÜbernehemen(TextBox3.Text)
+            ErgÜbernehmen(TextBox3.Text)
         Else
             SPC = 0
         End If
