@@ -8,7 +8,7 @@ Public Class Form6
     ''' once the table is bound and its columns are added. SetupDataGrid1 indexes Columns(0) to
     ''' Columns(9) and Einlesen writes into rows 1 to 15, so both fail on an empty grid.
     ''' </summary>
-    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form6_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DataGrid1DATEN()
         SetupDataGrid1()
         Einlesen()
@@ -169,7 +169,7 @@ Public Class Form6
     ''' Each player's G and V columns share one background, alternating LightYellow and LightCyan
     ''' from player to player so the four pairs stand apart. Columns 0 and 1 get their own colours.
     ''' </summary>
-    Private Sub DataGridView2_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
+    Private Sub DataGridView1_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
         If e.ColumnIndex = 0 Then e.CellStyle.BackColor = Color.Beige
         If e.ColumnIndex = 1 Then e.CellStyle.BackColor = Color.White
         If e.ColumnIndex = 2 Then e.CellStyle.BackColor = Color.LightYellow
