@@ -61,11 +61,7 @@ Public Class UC_Gesamtergebnis
         End If
     End Sub
 
-    ''' <summary>
-    ''' This name lacks the underscore of the others; only the Handles clause connects it to
-    ''' TextBox6.
-    ''' </summary>
-    Private Sub TextBox6TextChanged(sender As Object, e As EventArgs) Handles TextBox6.TextChanged
+    Private Sub TextBox6_TextChanged(sender As Object, e As EventArgs) Handles TextBox6.TextChanged
         On Error Resume Next
         If TextBox6.Text < 0 Then
             TextBox6.ForeColor = Color.Red
