@@ -503,11 +503,10 @@ Public Class UC_Spielergebnis
         RadioButton6.Checked = False
         RadioButton5.Checked = False
         RadioButton3.Checked = False
-        ' 0 is BorderStyle.None.
-        Label1.BorderStyle = 0
-        Label2.BorderStyle = 0
-        Label3.BorderStyle = 0
-        Label4.BorderStyle = 0
+        Label1.BorderStyle = BorderStyle.None
+        Label2.BorderStyle = BorderStyle.None
+        Label3.BorderStyle = BorderStyle.None
+        Label4.BorderStyle = BorderStyle.None
     End Sub
     ''' <summary>
     ''' Snapshots Form1.f1 to f4 into _f1 to _f4. Call this after every change of factors that
